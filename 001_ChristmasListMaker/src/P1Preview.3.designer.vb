@@ -1,0 +1,4 @@
+Partial Class P1Preview
+    Inherits System.Windows.Forms.Form
+
+End Class
