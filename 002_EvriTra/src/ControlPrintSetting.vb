@@ -10,6 +10,7 @@ Public Class ControlPrintSetting
         PrintAsText
         PrintAsImage
         PrintAsOwnerDrawn
+        PrintNormal = PrintAsText
     End Enum
 
     Public Enum MultiPagePrintMethods
@@ -17,6 +18,7 @@ Public Class ControlPrintSetting
         PrintOnOddPages
         PrintOnEvenPages
         PrintOnlyOnSpecifiedLogicalPages
+        Normal = PrintOnEveryPage
     End Enum
 
     ''' <summary>
@@ -26,6 +28,7 @@ Public Class ControlPrintSetting
         Top = 1
         Centre
         Bottom
+        Middle = Centre
     End Enum
 
     ''' <summary>
@@ -36,11 +39,13 @@ Public Class ControlPrintSetting
         Left = 1
         Centre
         Right
+        Center = Centre
     End Enum
 
     Public Enum DataOverflowActions
         TruncateToFit
         CreateNewPage
+        ListAll = CreateNewPage
     End Enum
 
     Private _Control As System.Windows.Forms.Control
@@ -356,6 +361,10 @@ Public Class ControlPrintSetting
             If info Is Nothing Then
                 Dim bold As New Bitmap(Me._Control.Width, Me._Control.Height)
                 Me._Control.DrawToBitmap(bold, Me._Control.ClientRectangle)
+                ' Mono's DrawToBitmap leaves out child controls, so each child is drawn in its place.
+                For Each child As System.Windows.Forms.Control In Me._Control.Controls
+                    child.DrawToBitmap(bold, child.Bounds)
+                Next
                 Return bold
             End If
         End If

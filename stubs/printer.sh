@@ -1,0 +1,19 @@
+#!/usr/bin/env bash
+# Stand-in for a real printer: Debian's CUPS with its PDF printer, made the default printer, so
+# that print preview and Print work under Mono. Printed pages land as PDF files in ~/PDF.
+# Installs cups and printer-driver-cups-pdf when missing and starts cupsd when none runs; prints
+# the PID of the cupsd it started (nothing when one already ran), so the caller can end it.
+set -e
+if ! command -v cupsd >/dev/null || [ ! -e /usr/lib/cups/backend/cups-pdf ]; then
+  apt-get update -qq >&2
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq cups printer-driver-cups-pdf >&2
+fi
+if ! pgrep -x cupsd >/dev/null; then
+  /usr/sbin/cupsd -f >/dev/null 2>&1 &
+  echo $!
+fi
+for i in $(seq 1 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.2; done
+if ! lpstat -p PDF >/dev/null 2>&1; then
+  lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_noopt.ppd -E >&2
+fi
+lpadmin -d PDF >&2
