@@ -123,9 +123,9 @@ Public Class Uploader1
         If Form1.P1txtPicture1.Text <> "" Then
             ' This relies on implicit conversion between Integer and String: the index plus one is
             ' stored as text and read back by Substring. "C:\Pics\red bike.jpg" gives 8, then "red
-            ' bike.jpg", then "redbike.jpg" with upload2 in front. With no backslash, -1 + 1 keeps
-            ' the whole text.
-            pic1 = Form1.P1txtPicture1.Text.LastIndexOf("\") + 1
+            ' bike.jpg", then "redbike.jpg" with upload2 in front. The split is at the platform's
+            ' directory separator ("/" on Mono); with none, -1 + 1 keeps the whole text.
+            pic1 = Form1.P1txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic1 = Form1.P1txtPicture1.Text.Substring(pic1)
             pic1 = pic1.Replace(" ", "")
             pic1 = upload2 & pic1
@@ -133,35 +133,35 @@ Public Class Uploader1
 
         End If
         If Form1.P2txtPicture1.Text <> "" Then
-            pic2 = Form1.P2txtPicture1.Text.LastIndexOf("\") + 1
+            pic2 = Form1.P2txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic2 = Form1.P2txtPicture1.Text.Substring(pic2)
             pic2 = pic2.Replace(" ", "")
             pic2 = upload2 & pic2
             My.Computer.FileSystem.CopyFile(Form1.P2txtPicture1.Text, Form1.progpath & "\" & pic2)
         End If
         If Form1.P3txtPicture1.Text <> "" Then
-            pic3 = Form1.P3txtPicture1.Text.LastIndexOf("\") + 1
+            pic3 = Form1.P3txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic3 = Form1.P3txtPicture1.Text.Substring(pic3)
             pic3 = pic3.Replace(" ", "")
             pic3 = upload2 & pic3
             My.Computer.FileSystem.CopyFile(Form1.P3txtPicture1.Text, Form1.progpath & "\" & pic3)
         End If
         If Form1.P4txtPicture1.Text <> "" Then
-            pic4 = Form1.P4txtPicture1.Text.LastIndexOf("\") + 1
+            pic4 = Form1.P4txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic4 = Form1.P4txtPicture1.Text.Substring(pic4)
             pic4 = pic4.Replace(" ", "")
             pic4 = upload2 & pic4
             My.Computer.FileSystem.CopyFile(Form1.P4txtPicture1.Text, Form1.progpath & "\" & pic4)
         End If
         If Form1.P5txtPicture1.Text <> "" Then
-            pic5 = Form1.P5txtPicture1.Text.LastIndexOf("\") + 1
+            pic5 = Form1.P5txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic5 = Form1.P5txtPicture1.Text.Substring(pic5)
             pic5 = pic5.Replace(" ", "")
             pic5 = upload2 & pic5
             My.Computer.FileSystem.CopyFile(Form1.P5txtPicture1.Text, Form1.progpath & "\" & pic5)
         End If
         If Form1.P6txtPicture1.Text <> "" Then
-            pic6 = Form1.P6txtPicture1.Text.LastIndexOf("\") + 1
+            pic6 = Form1.P6txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic6 = Form1.P6txtPicture1.Text.Substring(pic6)
             pic6 = pic6.Replace(" ", "")
             pic6 = upload2 & pic6
@@ -169,28 +169,28 @@ Public Class Uploader1
 
         End If
         If Form1.P7txtPicture1.Text <> "" Then
-            pic7 = Form1.P7txtPicture1.Text.LastIndexOf("\") + 1
+            pic7 = Form1.P7txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic7 = Form1.P7txtPicture1.Text.Substring(pic7)
             pic7 = pic7.Replace(" ", "")
             pic7 = upload2 & pic7
             My.Computer.FileSystem.CopyFile(Form1.P7txtPicture1.Text, Form1.progpath & "\" & pic7)
         End If
         If Form1.P8txtPicture1.Text <> "" Then
-            pic8 = Form1.P8txtPicture1.Text.LastIndexOf("\") + 1
+            pic8 = Form1.P8txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic8 = Form1.P8txtPicture1.Text.Substring(pic8)
             pic8 = pic8.Replace(" ", "")
             pic8 = upload2 & pic8
             My.Computer.FileSystem.CopyFile(Form1.P8txtPicture1.Text, Form1.progpath & "\" & pic8)
         End If
         If Form1.P9txtPicture1.Text <> "" Then
-            pic9 = Form1.P9txtPicture1.Text.LastIndexOf("\") + 1
+            pic9 = Form1.P9txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic9 = Form1.P9txtPicture1.Text.Substring(pic9)
             pic9 = pic9.Replace(" ", "")
             pic9 = upload2 & pic9
             My.Computer.FileSystem.CopyFile(Form1.P9txtPicture1.Text, Form1.progpath & "\" & pic9)
         End If
         If Form1.P10txtPicture1.Text <> "" Then
-            pic10 = Form1.P10txtPicture1.Text.LastIndexOf("\") + 1
+            pic10 = Form1.P10txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic10 = Form1.P10txtPicture1.Text.Substring(pic10)
             pic10 = pic10.Replace(" ", "")
             pic10 = upload2 & pic10
