@@ -4,15 +4,15 @@
 Friend Class DataGridUtilities
 
     ''' <summary>
-    ''' Takes each column's font, colours and alignment from the style its cells inherit. NotSet
-    ''' keeps CellFormat's top and left alignment.
+    ''' Takes each column's font, colours and alignment from the style its cells inherit, with the
+    ''' grid's font where that style has none. NotSet keeps CellFormat's top and left alignment.
     ''' </summary>
     Public Shared Function GetDefaultColumnFormats(ByVal grid As DataGridView) As GridColumnFormatCollection
         Dim formats As New GridColumnFormatCollection
         For Each column As DataGridViewColumn In grid.Columns
             Dim format As New CellFormat
             With column.InheritedStyle
-                format.Font = .Font
+                format.Font = If(.Font, grid.Font)
                 format.ForeColour = .ForeColor
                 format.BackColour = .BackColor
                 Select Case .Alignment
