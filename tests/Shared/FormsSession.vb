@@ -2,26 +2,48 @@ Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
-''' Drives Windows Forms code as a user would: each test body runs on its own STA thread, so it has
-''' its own default form instances, and the modal windows it opens are answered from a timer.
+''' Drives Windows Forms code as a user would: test bodies run on one STA thread, as the program's
+''' own code does, and the modal windows they open are answered from a timer.
 ''' </summary>
 Public Module FormsSession
 
+    Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
+
     ''' <summary>
-    ''' Runs body on a new STA thread and rethrows whatever it threw.
+    ''' The one thread all test bodies share. Mono's Windows Forms stops loading picture boxes once
+    ''' a modal window has run on another thread, so the bodies take turns on this one.
+    ''' </summary>
+    Private ReadOnly UiThread As Thread = StartUiThread()
+
+    Private Function StartUiThread() As Thread
+        Dim worker As New Thread(Sub()
+                                     For Each job As Action In Work.GetConsumingEnumerable
+                                         job()
+                                     Next
+                                 End Sub)
+        worker.IsBackground = True
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+        Return worker
+    End Function
+
+    ''' <summary>
+    ''' Runs body on the UI thread and rethrows whatever it threw.
     ''' </summary>
     Public Sub OnUiThread(ByVal body As Action)
         Dim failure As Exception = Nothing
-        Dim worker As New Thread(Sub()
-                                     Try
-                                         body()
-                                     Catch ex As Exception
-                                         failure = ex
-                                     End Try
-                                 End Sub)
-        worker.SetApartmentState(ApartmentState.STA)
-        worker.Start()
-        worker.Join()
+        Using done As New ManualResetEventSlim
+            Work.Add(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
         If failure IsNot Nothing Then
             System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         End If
@@ -39,7 +61,7 @@ Public Module FormsSession
         Using timer As New System.Windows.Forms.Timer With {.Interval = 200}
             AddHandler timer.Tick, Sub()
                                        For Each window As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                           If window.Modal AndAlso Not answered.Contains(window) Then
+                                           If window.Modal AndAlso window.IsHandleCreated AndAlso Not answered.Contains(window) Then
                                                answered.Add(window)
                                                Dim answer As Action(Of Form) = Nothing
                                                If window.GetType.Name = "MessageBoxForm" Then
