@@ -12,7 +12,7 @@ if ! pgrep -x cupsd >/dev/null; then
   /usr/sbin/cupsd -f >/dev/null 2>&1 &
   echo $!
 fi
-for i in $(seq 1 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.2; done
+for i in $(seq 1 50); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.2; done
 if ! lpstat -p PDF >/dev/null 2>&1; then
   lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_noopt.ppd -E >&2
 fi
