@@ -21,7 +21,7 @@ if [ ${#missing[@]} -gt 0 ]; then
 fi
 
 cupsd_pid=$(stubs/printer.sh)
-trap '[ -n "$cupsd_pid" ] && kill "$cupsd_pid"' EXIT
+trap 'stubs/printer.sh stop "$cupsd_pid"' EXIT
 export MONO_IOMAP=all FONTCONFIG_FILE="$here/stubs/fonts.conf"
 run() { if [ -n "${DISPLAY:-}" ]; then "$@"; else xvfb-run -a "$@"; fi; }
 
