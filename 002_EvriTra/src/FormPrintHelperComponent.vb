@@ -240,7 +240,10 @@ Public Class FormPrintHelperComponent
             ' The document is reassigned on every call, so the preview always shows
             ' PrintDocument_Form.
             .Document = PrintDocument_Form
+            ' Mono's preview leaves its own controller on the document, so a later Print would print nothing.
+            Dim printController As System.Drawing.Printing.PrintController = PrintDocument_Form.PrintController
             .ShowDialog()
+            PrintDocument_Form.PrintController = printController
         End With
 
     End Sub

@@ -228,7 +228,6 @@ Public Class ChristmasListMakerTests
 
     <Fact>
     Public Sub PrintSendsTheListPageToTheDefaultPrinter()
-        Dim pdfFolder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim started As Date = Date.Now.AddSeconds(-1)
         OnUiThread(Sub()
                        MainForm.Show()
@@ -243,12 +242,7 @@ Public Class ChristmasListMakerTests
                        Preview.Close()
                        MainForm.Close()
                    End Sub)
-        Dim deadline As Date = Date.Now.AddSeconds(60)
-        Dim printed As Func(Of Boolean) = Function() Directory.Exists(pdfFolder) AndAlso Directory.GetFiles(pdfFolder, "*.pdf").Any(Function(pdf) File.GetLastWriteTime(pdf) >= started)
-        Do Until printed() OrElse Date.Now > deadline
-            Threading.Thread.Sleep(500)
-        Loop
-        Assert.True(printed())
+        Assert.True(PdfPrintedSince(started))
     End Sub
 
     <Fact>

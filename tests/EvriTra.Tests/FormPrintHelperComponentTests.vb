@@ -146,6 +146,27 @@ Public Class FormPrintHelperComponentTests
     End Sub
 
     <Fact>
+    Public Sub PrintAfterAPreviewReachesThePrinter()
+        Dim started As Date = Date.Now.AddSeconds(-1)
+        OnUiThread(Sub()
+                       Using form As New Form, components As New System.ComponentModel.Container
+                           Dim printer As New FormPrintHelperComponent(components)
+                           Dim caption As New Label With {.Text = "Page"}
+                           form.Controls.Add(caption)
+                           printer.SetPrint(caption, True)
+                           Dim previews As New List(Of Form)
+                           Answering(AddressOf printer.Preview, Sub(dialog)
+                                                                    previews.Add(dialog)
+                                                                    dialog.Close()
+                                                                End Sub)
+                           Assert.IsType(Of PrintPreviewDialog)(previews.Single)
+                           printer.Print()
+                       End Using
+                   End Sub)
+        Assert.True(PdfPrintedSince(started))
+    End Sub
+
+    <Fact>
     Public Sub UnknownPropertyToPrintAndNoLogicalPagesAreRefused()
         Using form As New Form, components As New System.ComponentModel.Container
             Dim printer As New FormPrintHelperComponent(components)

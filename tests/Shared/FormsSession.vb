@@ -119,6 +119,19 @@ Public Module FormsSession
     End Sub
 
     ''' <summary>
+    ''' Waits, for at most a minute, until the CUPS-PDF printer has written a PDF since the given time.
+    ''' </summary>
+    Public Function PdfPrintedSince(ByVal started As Date) As Boolean
+        Dim pdfFolder As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim deadline As Date = Date.Now.AddSeconds(60)
+        Dim printed As Func(Of Boolean) = Function() IO.Directory.Exists(pdfFolder) AndAlso IO.Directory.GetFiles(pdfFolder, "*.pdf").Any(Function(pdf) IO.File.GetLastWriteTime(pdf) >= started)
+        Do Until printed() OrElse Date.Now > deadline
+            Thread.Sleep(500)
+        Loop
+        Return printed()
+    End Function
+
+    ''' <summary>
     ''' Every control inside the given one, at any depth.
     ''' </summary>
     Public Function AllControls(ByVal parent As Control) As List(Of Control)
