@@ -10,9 +10,9 @@ Public Class Form1
     Public progpath As String
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The working directory is moved to the program folder so that the relative "save.clst"
-        ' template used by btnSave_Click resolves there, not wherever the program was launched
-        ' from.
+        ' The working directory is moved to the program folder, and progpath keeps that folder for
+        ' the "save.clst" template used by btnSave_Click, since a file dialog may move the working
+        ' directory later.
         My.Computer.FileSystem.CurrentDirectory = My.Application.Info.DirectoryPath
         progpath = My.Computer.FileSystem.CurrentDirectory
 
@@ -149,6 +149,8 @@ Public Class Form1
 
     Private Sub btnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
 
+        ' Each preview or print closes P1Preview, so the chosen colour is given to the new one.
+        cboColours_SelectedIndexChanged(sender, e)
         ' Slot n on the form feeds P1Preview's Name n, Notes n and Picture n. btnPrint_Click
         ' repeats the same mapping, so both must change together.
         P1Preview.P1Name1.Text = P1txtItem1.Text
@@ -205,7 +207,8 @@ Public Class Form1
         ' every 16 seconds.
         Timer1.Enabled = False
         P1Preview.Print.Preview()
-        P1Preview.Close()
+        ' A print still waiting on Timer2 works on this window, so it is left for that tick to close.
+        If Not Timer2.Enabled Then P1Preview.Close()
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
@@ -213,7 +216,7 @@ Public Class Form1
         ' a preview.
         Timer2.Enabled = False
         P1Preview.Print.Print()
-        P1Preview.Close()
+        If Not Timer1.Enabled Then P1Preview.Close()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -227,8 +230,8 @@ Public Class Form1
         If Savedlg.FileName.EndsWith("t") Then
             If My.Computer.FileSystem.FileExists(Savedlg.FileName) = False Then
                 ' Each save starts from a copy of the "save.clst" template in the program folder,
-                ' the working directory set in Form1_Load, and then fills in the keys.
-                My.Computer.FileSystem.CopyFile("save.clst", Savedlg.FileName)
+                ' progpath, and then fills in the keys.
+                My.Computer.FileSystem.CopyFile(IO.Path.Combine(progpath, "save.clst"), Savedlg.FileName)
                 ' The file holds [Settings] Name and [Item 1] to [Item 10], each with Picture,
                 ' Name and Notes. These must match the reads in Form1_Load and btnOpen_Click.
                 INIFile.INIFile.SetValue("Settings", "Name", txtName.Text, Savedlg.FileName)
@@ -282,7 +285,7 @@ Public Class Form1
                 ' when the target already exists. Every save therefore rebuilds the whole file
                 ' from the template.
                 My.Computer.FileSystem.DeleteFile(Savedlg.FileName)
-                My.Computer.FileSystem.CopyFile("save.clst", Savedlg.FileName)
+                My.Computer.FileSystem.CopyFile(IO.Path.Combine(progpath, "save.clst"), Savedlg.FileName)
                 INIFile.INIFile.SetValue("Settings", "Name", txtName.Text, Savedlg.FileName)
                 INIFile.INIFile.SetValue("Item 1", "Picture", P1txtPicture1.Text, Savedlg.FileName)
                 INIFile.INIFile.SetValue("Item 1", "Name", P1txtItem1.Text, Savedlg.FileName)
@@ -389,6 +392,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnPrint_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        cboColours_SelectedIndexChanged(sender, e)
 
         P1Preview.P1Name1.Text = P1txtItem1.Text
         P1Preview.P1Notes1.Text = P1txtNotes1.Text

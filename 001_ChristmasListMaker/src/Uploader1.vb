@@ -17,10 +17,11 @@ Public Class Uploader1
     Dim pic8 As String
     Dim pic9 As String
     Dim pic10 As String
+    Dim uploadFailed As Boolean
 
     ''' <summary>
-    ''' Sends one file's bytes and bare file name to the web service. Every exception is swallowed,
-    ''' so a missing file or a failed call leaves no trace and the caller carries on.
+    ''' Sends one file's bytes and bare file name to the web service. A missing file or a failed call
+    ''' sets uploadFailed, which btnUpload_Click checks before it goes on.
     ''' </summary>
     Public Sub UploadFile(ByVal filename As String)
         Try
@@ -48,7 +49,7 @@ Public Class Uploader1
                 fs.Dispose()
             End If
         Catch ex As Exception
-
+            uploadFailed = True
         End Try
     End Sub
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -71,8 +72,9 @@ Public Class Uploader1
         ' The only check on the address is that it holds an "@".
         If txtTo.Text.Contains("@") Then
             Label2.Visible = True
+            uploadFailed = False
             UploadFile(upload)
-            UploadFile(upload2)
+            UploadFile(Form1.progpath & "\" & upload2)
             ' These checks must match the ones in Uploader1_Load. picN is only set there, and only
             ' when the same text box was filled, so changing a picture box while this window is
             ' open breaks the path.
@@ -87,9 +89,14 @@ Public Class Uploader1
             If Form1.P9txtPicture1.Text <> "" Then UploadFile(Form1.progpath & "\" & pic9)
             If Form1.P10txtPicture1.Text <> "" Then UploadFile(Form1.progpath & "\" & pic10)
 
-            ' These deletes run even if an upload failed, since UploadFile hides every error. Only
-            ' the copies made in Uploader1_Load are removed, and the user's original pictures stay
-            ' where they were.
+            ' A failed upload keeps the copies and sends no mail, so that E-Mail can be tried again.
+            If uploadFailed Then
+                Label2.Visible = False
+                MsgBox("The list could not be sent, please try again")
+                Exit Sub
+            End If
+            ' Only the copies made in Uploader1_Load are removed, and the user's original pictures
+            ' stay where they were.
             My.Computer.FileSystem.DeleteFile(upload)
             If Form1.P1txtPicture1.Text <> "" Then My.Computer.FileSystem.DeleteFile(Form1.progpath & "\" & pic1)
             If Form1.P2txtPicture1.Text <> "" Then My.Computer.FileSystem.DeleteFile(Form1.progpath & "\" & pic2)
@@ -103,7 +110,7 @@ Public Class Uploader1
             If Form1.P10txtPicture1.Text <> "" Then My.Computer.FileSystem.DeleteFile(Form1.progpath & "\" & pic10)
             ' Navigating the hidden browser to a mailto link hands the message to the default mail
             ' program. The viewer link carries only the list's file name, without the folder.
-            WebBrowser1.Navigate("mailto:" & mailto & "?subject=" & Form1.txtName.Text & "'s Christmas wish list&body=Hello this is my Christmas wish list to see my christmas wish list goto http://www.christmaslist.example/viewer.aspx?file=" & upload2)
+            WebBrowser1.Navigate("mailto:" & mailto & "?subject=" & Uri.EscapeDataString(Form1.txtName.Text & "'s Christmas wish list") & "&body=" & Uri.EscapeDataString("Hello this is my Christmas wish list to see my christmas wish list goto http://www.christmaslist.example/viewer.aspx?file=" & Uri.EscapeDataString(upload2)))
             Label2.Visible = False
         Else
             MsgBox("Please enter a valid e-mail address")
@@ -117,18 +124,19 @@ Public Class Uploader1
         ' progpath\My_List_<year>_<ticks><month><day>.clst. The tick values keep repeated runs
         ' from reusing a name, which matters because CopyFile does not overwrite an existing file.
         upload = Form1.progpath & "\" & Form1.txtName.Text.Replace(" ", "_") & "_" & My.Computer.Clock.LocalTime.Year & "_" & My.Computer.Clock.TickCount & My.Computer.Clock.LocalTime.Ticks & My.Computer.Clock.LocalTime.Month & My.Computer.Clock.LocalTime.Day & ".clst"
-        ' This is computed separately from upload, so the clock is read a second time.
-        upload2 = Form1.txtName.Text.Replace(" ", "_") & "_" & My.Computer.Clock.LocalTime.Year & "_" & My.Computer.Clock.TickCount & My.Computer.Clock.LocalTime.Ticks & My.Computer.Clock.LocalTime.Month & My.Computer.Clock.LocalTime.Day & ".clst"
+        ' The same name without the folder, so that the mailed link names the uploaded file.
+        upload2 = upload.Substring(Form1.progpath.Length + 1)
         'get picture file names
         If Form1.P1txtPicture1.Text <> "" Then
             ' This relies on implicit conversion between Integer and String: the index plus one is
             ' stored as text and read back by Substring. "C:\Pics\red bike.jpg" gives 8, then "red
-            ' bike.jpg", then "redbike.jpg" with upload2 in front. The split is at the platform's
-            ' directory separator ("/" on Mono); with none, -1 + 1 keeps the whole text.
+            ' bike.jpg", then "redbike.jpg" with upload2 and the item number in front, so that two
+            ' items' pictures of the same name get copies of their own. The split is at the
+            ' platform's directory separator ("/" on Mono); with none, -1 + 1 keeps the whole text.
             pic1 = Form1.P1txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic1 = Form1.P1txtPicture1.Text.Substring(pic1)
             pic1 = pic1.Replace(" ", "")
-            pic1 = upload2 & pic1
+            pic1 = upload2 & "1_" & pic1
             My.Computer.FileSystem.CopyFile(Form1.P1txtPicture1.Text, Form1.progpath & "\" & pic1)
 
         End If
@@ -136,35 +144,35 @@ Public Class Uploader1
             pic2 = Form1.P2txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic2 = Form1.P2txtPicture1.Text.Substring(pic2)
             pic2 = pic2.Replace(" ", "")
-            pic2 = upload2 & pic2
+            pic2 = upload2 & "2_" & pic2
             My.Computer.FileSystem.CopyFile(Form1.P2txtPicture1.Text, Form1.progpath & "\" & pic2)
         End If
         If Form1.P3txtPicture1.Text <> "" Then
             pic3 = Form1.P3txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic3 = Form1.P3txtPicture1.Text.Substring(pic3)
             pic3 = pic3.Replace(" ", "")
-            pic3 = upload2 & pic3
+            pic3 = upload2 & "3_" & pic3
             My.Computer.FileSystem.CopyFile(Form1.P3txtPicture1.Text, Form1.progpath & "\" & pic3)
         End If
         If Form1.P4txtPicture1.Text <> "" Then
             pic4 = Form1.P4txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic4 = Form1.P4txtPicture1.Text.Substring(pic4)
             pic4 = pic4.Replace(" ", "")
-            pic4 = upload2 & pic4
+            pic4 = upload2 & "4_" & pic4
             My.Computer.FileSystem.CopyFile(Form1.P4txtPicture1.Text, Form1.progpath & "\" & pic4)
         End If
         If Form1.P5txtPicture1.Text <> "" Then
             pic5 = Form1.P5txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic5 = Form1.P5txtPicture1.Text.Substring(pic5)
             pic5 = pic5.Replace(" ", "")
-            pic5 = upload2 & pic5
+            pic5 = upload2 & "5_" & pic5
             My.Computer.FileSystem.CopyFile(Form1.P5txtPicture1.Text, Form1.progpath & "\" & pic5)
         End If
         If Form1.P6txtPicture1.Text <> "" Then
             pic6 = Form1.P6txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic6 = Form1.P6txtPicture1.Text.Substring(pic6)
             pic6 = pic6.Replace(" ", "")
-            pic6 = upload2 & pic6
+            pic6 = upload2 & "6_" & pic6
             My.Computer.FileSystem.CopyFile(Form1.P6txtPicture1.Text, Form1.progpath & "\" & pic6)
 
         End If
@@ -172,32 +180,32 @@ Public Class Uploader1
             pic7 = Form1.P7txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic7 = Form1.P7txtPicture1.Text.Substring(pic7)
             pic7 = pic7.Replace(" ", "")
-            pic7 = upload2 & pic7
+            pic7 = upload2 & "7_" & pic7
             My.Computer.FileSystem.CopyFile(Form1.P7txtPicture1.Text, Form1.progpath & "\" & pic7)
         End If
         If Form1.P8txtPicture1.Text <> "" Then
             pic8 = Form1.P8txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic8 = Form1.P8txtPicture1.Text.Substring(pic8)
             pic8 = pic8.Replace(" ", "")
-            pic8 = upload2 & pic8
+            pic8 = upload2 & "8_" & pic8
             My.Computer.FileSystem.CopyFile(Form1.P8txtPicture1.Text, Form1.progpath & "\" & pic8)
         End If
         If Form1.P9txtPicture1.Text <> "" Then
             pic9 = Form1.P9txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic9 = Form1.P9txtPicture1.Text.Substring(pic9)
             pic9 = pic9.Replace(" ", "")
-            pic9 = upload2 & pic9
+            pic9 = upload2 & "9_" & pic9
             My.Computer.FileSystem.CopyFile(Form1.P9txtPicture1.Text, Form1.progpath & "\" & pic9)
         End If
         If Form1.P10txtPicture1.Text <> "" Then
             pic10 = Form1.P10txtPicture1.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1
             pic10 = Form1.P10txtPicture1.Text.Substring(pic10)
             pic10 = pic10.Replace(" ", "")
-            pic10 = upload2 & pic10
+            pic10 = upload2 & "10_" & pic10
             My.Computer.FileSystem.CopyFile(Form1.P10txtPicture1.Text, Form1.progpath & "\" & pic10)
         End If
         'get file to upload from
-        My.Computer.FileSystem.CopyFile("save.clst", upload)
+        My.Computer.FileSystem.CopyFile(Path.Combine(Form1.progpath, "save.clst"), upload)
         'INIFile.INIFile.SetValue Section, Key, NewValue, FileName 
         INIFile.INIFile.SetValue("Settings", "Name", Form1.txtName.Text, upload)
         ' An empty picture box leaves its picN as Nothing, and that value is still written under

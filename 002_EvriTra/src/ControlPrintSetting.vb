@@ -287,7 +287,8 @@ Public Class ControlPrintSetting
                 Else
                     ' Draws at 1:1 scale and crops the image to the rectangle. The offsets mark
                     ' where the visible window starts. For an image 200 high in a 100-high box,
-                    ' Centre gives v = 50 and Bottom gives v = 100.
+                    ' Centre gives v = 50 and Bottom gives v = 100. An image smaller than the box
+                    ' gives a negative offset, which moves it right or down inside the box.
                     Dim h As Integer
                     Dim v As Integer
                     Select Case Me.VerticalAlignment
@@ -305,12 +306,12 @@ Public Class ControlPrintSetting
                     If controlimage.Width > Me.BoundingRectangle.Width Then
                         visibleimagebounds.X += h
                     Else
-                        visibleimagebounds.X -= h
+                        visibleimagebounds.X += h
                     End If
                     If controlimage.Height > Me.BoundingRectangle.Height Then
                         visibleimagebounds.Y += v
                     Else
-                        visibleimagebounds.Y -= v
+                        visibleimagebounds.Y += v
                     End If
                     ' Source and destination rectangles are the same size, so the image is not
                     ' scaled.
@@ -331,6 +332,8 @@ Public Class ControlPrintSetting
                     bold.Alignment = StringAlignment.Center
                 End If
                 Canvas.DrawString(Me.GetControlText, Me.PrintFont, controlforecolorbrush, Me.BoundingRectangle, bold)
+                controlforecolorbrush.Dispose()
+                bold.Dispose()
             ' Draws nothing beyond background and borders. A subclass must override PrintOnPage to
             ' draw the content.
             Case ControlPrintMethods.PrintAsOwnerDrawn

@@ -355,8 +355,8 @@ Public Class RTFControlPrintSetting
                 _TotalLines = _Lines.Length
             End With
         Else
-            ' Only the total is taken here. Paging continues from _CurrentChar, which FormatRange
-            ' updates.
+            ' Paging starts again from the first character, and FormatRange moves _CurrentChar on.
+            _CurrentChar = 0
             _TotalChars = RichTextBoxControl.TextLength
         End If
     End Sub
@@ -367,9 +367,9 @@ Public Class RTFControlPrintSetting
 
     Public Overrides ReadOnly Property HasMorePages As Boolean
         Get
-            ' With TruncateToFit the control never spans more than one page, whatever text
-            ' remains.
-            If DataOverflowAction = DataOverflowActions.TruncateToFit Then
+            ' With TruncateToFit, or when not printed as text, the control never spans more than
+            ' one page, whatever text remains.
+            If DataOverflowAction = DataOverflowActions.TruncateToFit OrElse PrintMethod <> ControlPrintMethods.PrintAsText Then
                 Return False
             Else
                 If RichTextBoxPrintMethod = RichTextBoxPrintMethods.PlainText Then

@@ -98,6 +98,11 @@ Public Class FormPrintHelperComponent
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
+            ' The dialogs and the document are not in components, so they are disposed here.
+            PrintPreviewDialog_FormPrint.Dispose()
+            PrintDialog_Form.Dispose()
+            PageSetupDialog_FormPrint.Dispose()
+            PrintDocument_Form.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
@@ -719,6 +724,17 @@ Public Sub SetTableColumnFormats(ByVal myControl As System.Windows.Forms.Control
             _PreviewMode = False
         End If
 
+        ' The paper kind is applied here, where the printer's paper sizes are known. Custom names
+        ' no size, so paper of a custom size, as PageSetup may leave it, is kept.
+        With PrintDocument_Form.DefaultPageSettings
+            For Each size As Drawing.Printing.PaperSize In .PrinterSettings.PaperSizes
+                If size.Kind = _PaperSize AndAlso _PaperSize <> Drawing.Printing.PaperKind.Custom Then
+                    .PaperSize = size
+                    Exit For
+                End If
+            Next
+        End With
+
         'Raise the beforeprint event
         RaiseEvent BeforePrint(Me, New BeforePrintEventArgs)
         ' The logical page is one-based and the physical counter starts at 0 because PrintPage
@@ -861,7 +877,7 @@ Public Sub SetTableColumnFormats(ByVal myControl As System.Windows.Forms.Control
     Private Sub DrawString(ByVal Canvas As System.Drawing.Graphics, ByVal PrintableArea As System.Drawing.Rectangle, ByVal VerticalAlignmentIn As ControlPrintSetting.VerticalAlignments, ByVal HorizontalAlignmentIn As ControlPrintSetting.HorizontalAlignments, ByVal ForegroundBrush As System.Drawing.Brush, ByVal Trimming As System.Drawing.StringTrimming, ByVal FontIn As System.Drawing.Font, ByVal TextIn As String)
 
         Dim myStringFormat As New StringFormat
-        ' Left maps to Near and Right to Far. Any other value centres the text.
+        ' Left and Top map to Near, Right and Bottom to Far. Any other value centres the text.
         If HorizontalAlignmentIn = ControlPrintSetting.HorizontalAlignments.Left Then
             myStringFormat.Alignment = StringAlignment.Near
         ElseIf HorizontalAlignmentIn = ControlPrintSetting.HorizontalAlignments.Right Then
@@ -869,8 +885,16 @@ Public Sub SetTableColumnFormats(ByVal myControl As System.Windows.Forms.Control
         Else
             myStringFormat.Alignment = StringAlignment.Center
         End If
+        If VerticalAlignmentIn = ControlPrintSetting.VerticalAlignments.Top Then
+            myStringFormat.LineAlignment = StringAlignment.Near
+        ElseIf VerticalAlignmentIn = ControlPrintSetting.VerticalAlignments.Bottom Then
+            myStringFormat.LineAlignment = StringAlignment.Far
+        Else
+            myStringFormat.LineAlignment = StringAlignment.Center
+        End If
 
         Canvas.DrawString(TextIn, FontIn, ForegroundBrush, PrintableArea, myStringFormat)
+        myStringFormat.Dispose()
 
     End Sub
 

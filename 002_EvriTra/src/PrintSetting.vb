@@ -170,6 +170,7 @@ Friend Class PrintSetting
         Dim bold As Brush = Brushes.Transparent
         bold = New SolidBrush(Me.BackColour)
         canvas.FillRectangle(bold, Me.BoundingRectangle)
+        bold.Dispose()
     End Sub
 
     ''' <summary>

@@ -145,6 +145,8 @@ Public Class ChristmasListMakerTests
 
                        MainForm.P1txtItem1.Text = "Blue bike"
                        MainForm.P10txtNotes1.Text = ""
+                       ' A file dialog may have moved the working directory away from the program.
+                       Directory.SetCurrentDirectory(TempFolder)
                        Answering(Sub() ClickOn(MainForm.btnSave), FileName(listPath))
                        Assert.Equal("Blue bike", ListFile.GetValue("Item 1", "Name", listPath))
                        Assert.Equal("", ListFile.GetValue("Item 10", "Notes", listPath))
@@ -261,12 +263,18 @@ Public Class ChristmasListMakerTests
     End Sub
 
     ''' <summary>
-    ''' Fills the main window as a user would and answers the E-mail window with this address.
-    ''' Gives the messages shown and the program's folder.
+    ''' The list's file name that the E-mail window put in the mailed viewer link.
+    ''' </summary>
+    Private linkedFile As String
+
+    ''' <summary>
+    ''' Fills the main window as a user would, with two pictures of the same name from different
+    ''' folders, and, with the working directory moved away as a file dialog may, answers the
+    ''' E-mail window with this address. Gives the messages shown and the program's folder.
     ''' </summary>
     Private Function EmailList(ByVal name As String, ByVal address As String, ByRef messages As List(Of String)) As String
-        Dim bike As String = NewPicture("red bike.png", Color.Red)
-        Dim kite As String = NewPicture("kite.png", Color.Blue)
+        Dim bike As String = NewPicture("my picture.png", Color.Red)
+        Dim kite As String = NewPicture("my picture.png", Color.Blue)
         Dim shown As List(Of String) = Nothing
         Dim programFolder As String = Nothing
         OnUiThread(Sub()
@@ -276,9 +284,11 @@ Public Class ChristmasListMakerTests
                        MainForm.P1txtPicture1.Text = bike
                        MainForm.P6txtItem1.Text = "Kite"
                        MainForm.P6txtPicture1.Text = kite
+                       Directory.SetCurrentDirectory(TempFolder)
                        shown = Answering(Sub() ClickOn(MainForm.btnEmail), Sub(window)
                                                                               AllControls(window).OfType(Of TextBox).Single.Text = address
                                                                               Press("E-Mail")(window)
+                                                                              linkedFile = CStr(GetType(Uploader1).GetField("upload2", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window))
                                                                               window.Close()
                                                                           End Sub)
                        programFolder = MainForm.progpath
@@ -300,10 +310,30 @@ Public Class ChristmasListMakerTests
         Assert.StartsWith("Mail_Test_", Path.GetFileName(listPath))
         Assert.Equal("Mail Test", ListFile.GetValue("Settings", "Name", listPath))
         Assert.Equal("Kite", ListFile.GetValue("Item 6", "Name", listPath))
-        Assert.EndsWith("redbike.png", ListFile.GetValue("Item 1", "Picture", listPath))
-        Assert.True(File.Exists(Path.Combine(uploads, ListFile.GetValue("Item 1", "Picture", listPath))))
-        Assert.True(File.Exists(Path.Combine(uploads, ListFile.GetValue("Item 6", "Picture", listPath))))
+        Assert.EndsWith("mypicture.png", ListFile.GetValue("Item 1", "Picture", listPath))
+        Using bike As New Bitmap(Path.Combine(uploads, ListFile.GetValue("Item 1", "Picture", listPath))), kite As New Bitmap(Path.Combine(uploads, ListFile.GetValue("Item 6", "Picture", listPath)))
+            Assert.Equal(Color.Red.ToArgb, bike.GetPixel(0, 0).ToArgb)
+            Assert.Equal(Color.Blue.ToArgb, kite.GetPixel(0, 0).ToArgb)
+        End Using
         Assert.Empty(Directory.GetFiles(programFolder, "Mail_Test_*"))
+        ' The mailed viewer link names the uploaded list.
+        Assert.Equal(Path.GetFileName(listPath), linkedFile)
+    End Sub
+
+    <Fact>
+    Public Sub EmailThatCannotUploadSaysSoAndKeepsTheCopies()
+        Dim notAFolder As String = Path.Combine(TempFolder, "uploads")
+        File.WriteAllText(notAFolder, "")
+        Environment.SetEnvironmentVariable("CHRISTMASLIST_UPLOADS", notAFolder)
+        Dim messages As List(Of String) = Nothing
+        Dim programFolder As String = EmailList("No Upload", "sam@example.com", messages)
+
+        Assert.Equal(New String() {"The list could not be sent, please try again"}, messages.ToArray)
+        Dim copies() As String = Directory.GetFiles(programFolder, "No_Upload_*")
+        Assert.Equal(3, copies.Length)
+        For Each copy As String In copies
+            File.Delete(copy)
+        Next
     End Sub
 
     <Fact>

@@ -28,12 +28,22 @@ Public Class FormPrintHelperComponentTests
                            printer.SetPrint(group, True)
                            printer.SetPrintMethod(group, ControlPrintMethods.PrintAsImage)
                            printer.SetBoundingRectangle(group, New Rectangle(0, 200, 200, 100))
+                           ' A picture smaller than its box, kept to the box's bottom right.
+                           Dim corner As New PictureBox With {.Image = picture.Image}
+                           form.Controls.Add(corner)
+                           printer.SetPrint(corner, True)
+                           printer.SetPrintMethod(corner, ControlPrintMethods.PrintAsImage)
+                           printer.SetBoundingRectangle(corner, New Rectangle(300, 100, 100, 100))
+                           printer.SetHorizontalAlignment(corner, HorizontalAlignments.Right)
+                           printer.SetVerticalAlignment(corner, VerticalAlignments.Bottom)
 
                            Dim page As Bitmap = PrintedPages(printer).Single
                            Assert.True(CountPixels(page, New Rectangle(0, 0, 400, 60), AddressOf IsDark) > 50)
                            Assert.Equal(Color.Lime.ToArgb, page.GetPixel(20, 120).ToArgb)
                            ' The group's child label lies at 50..110 x 30..60 inside the group.
                            Assert.Equal(Color.Red.ToArgb, page.GetPixel(80, 245).ToArgb)
+                           Assert.Equal(Color.Lime.ToArgb, page.GetPixel(380, 180).ToArgb)
+                           Assert.Equal(0, CountPixels(page, New Rectangle(300, 100, 60, 100), Function(c) c.ToArgb = Color.Lime.ToArgb))
                        End Using
                    End Sub)
     End Sub
@@ -102,6 +112,27 @@ Public Class FormPrintHelperComponentTests
                            printer.SetDataOverflowAction(notes, DataOverflowActions.TruncateToFit)
                            printer.SetDataOverflowAction(rich, DataOverflowActions.TruncateToFit)
                            Assert.Single(PrintedPages(printer))
+
+                           ' Printed as an image, the rich text box keeps to one page whatever text it holds.
+                           printer.SetDataOverflowAction(rich, DataOverflowActions.CreateNewPage)
+                           printer.SetPrintMethod(rich, ControlPrintMethods.PrintAsImage)
+                           AddHandler printer.PagePrinted, Sub(sender, e) e.Cancel = e.PhysicalPageNumber >= 5
+                           Assert.Single(PrintedPages(printer))
+                       End Using
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PaperKindSetsThePrintedPagesSize()
+        OnUiThread(Sub()
+                       Using form As New Form, components As New System.ComponentModel.Container
+                           Dim printer As New FormPrintHelperComponent(components)
+                           Dim caption As New Label With {.Text = "Page"}
+                           form.Controls.Add(caption)
+                           printer.SetPrint(caption, True)
+                           printer.PaperKind = Printing.PaperKind.Letter
+
+                           Assert.Equal(New Size(850, 1100), PrintedPages(printer).Single.Size)
                        End Using
                    End Sub)
     End Sub
