@@ -1,4 +1,0 @@
-Partial Class P1Preview
-    Inherits System.Windows.Forms.Form
-
-End Class
