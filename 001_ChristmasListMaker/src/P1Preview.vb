@@ -5,7 +5,7 @@ Partial Public Class P1Preview
     ''' Runs once when the form loads, so later changes to the name on Form1 don't reach the heading
     ''' until the preview is opened again.
     ''' </summary>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub P1Preview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Reads Form1's default instance. The & turns the year into text, so "Sam" gives "Sam's
         ' Christmas List " followed by the current year.
         Label1.Text = Form1.txtName.Text & "'s Christmas List " & DateTime.Now.Year()

@@ -26,25 +26,25 @@ Public Class Uploader1
     Public Sub UploadFile(ByVal filename As String)
         Try
 
-            Dim s As String = Path.GetFileName(filename)
+            Dim bareName As String = Path.GetFileName(filename)
             ' Create an array of bytes for the file upload
             Dim Uploader As New Uploader.FileUploader
-            Dim x As New System.IO.FileInfo(filename)
-            Dim B1 As Long = x.Length
-            Dim s2 As Double
-            ' The "/" here is floating division, so s2 is the size in millions of bytes. A file of
-            ' 4,800,000 bytes gives 4.8 and is sent, and one of 5,000,000 gives 5.0 and is skipped
-            ' without notice.
-            s2 = Convert.ToDouble(x.Length / 1000000)
-            If s2 < 5 Then
+            Dim info As New System.IO.FileInfo(filename)
+            Dim B1 As Long = info.Length
+            Dim megabytes As Double
+            ' The "/" here is floating division, so megabytes is the size in millions of bytes. A
+            ' file of 4,800,000 bytes gives 4.8 and is sent, and one of 5,000,000 gives 5.0 and is
+            ' skipped without notice.
+            megabytes = Convert.ToDouble(info.Length / 1000000)
+            If megabytes < 5 Then
                 Dim fs As New FileStream(filename, FileMode.Open, FileAccess.Read)
                 Dim br As BinaryReader = New BinaryReader(fs)
                 ' The size check keeps the length well inside Int32, so this conversion cannot
                 ' overflow.
-                Dim b() As Byte = br.ReadBytes(Convert.ToInt32(B1))
+                Dim bytes() As Byte = br.ReadBytes(Convert.ToInt32(B1))
                 br.Close()
                 ' Call the Web service
-                Dim result As String = Uploader.UploadFile(b, s)
+                Dim result As String = Uploader.UploadFile(bytes, bareName)
                 fs.Close()
                 fs.Dispose()
             End If

@@ -318,22 +318,22 @@ Public Class ControlPrintSetting
                     Canvas.DrawImage(controlimage, Me.BoundingRectangle, visibleimagebounds, GraphicsUnit.Pixel)
                 End If
             Case ControlPrintMethods.PrintAsText
-                Dim bold As StringFormat = New StringFormat
+                Dim textformat As StringFormat = New StringFormat
                 Dim controlforecolorbrush As Brush = Brushes.Black
                 controlforecolorbrush = New SolidBrush(Me.ForeColour)
                 ' Only horizontal alignment is applied to text, which starts at the top of the
                 ' rectangle. DrawString wraps the text inside the rectangle and clips whatever
                 ' falls outside it.
                 If Me.HorizontalAlignment = HorizontalAlignments.Left Then
-                    bold.Alignment = StringAlignment.Near
+                    textformat.Alignment = StringAlignment.Near
                 ElseIf Me.HorizontalAlignment = HorizontalAlignments.Right Then
-                    bold.Alignment = StringAlignment.Far
+                    textformat.Alignment = StringAlignment.Far
                 Else
-                    bold.Alignment = StringAlignment.Center
+                    textformat.Alignment = StringAlignment.Center
                 End If
-                Canvas.DrawString(Me.GetControlText, Me.PrintFont, controlforecolorbrush, Me.BoundingRectangle, bold)
+                Canvas.DrawString(Me.GetControlText, Me.PrintFont, controlforecolorbrush, Me.BoundingRectangle, textformat)
                 controlforecolorbrush.Dispose()
-                bold.Dispose()
+                textformat.Dispose()
             ' Draws nothing beyond background and borders. A subclass must override PrintOnPage to
             ' draw the content.
             Case ControlPrintMethods.PrintAsOwnerDrawn
@@ -362,13 +362,13 @@ Public Class ControlPrintSetting
         If info Is Nothing Then
             info = Me._Control.GetType.GetProperty("Image", GetType(Image))
             If info Is Nothing Then
-                Dim bold As New Bitmap(Me._Control.Width, Me._Control.Height)
-                Me._Control.DrawToBitmap(bold, Me._Control.ClientRectangle)
+                Dim snapshot As New Bitmap(Me._Control.Width, Me._Control.Height)
+                Me._Control.DrawToBitmap(snapshot, Me._Control.ClientRectangle)
                 ' Mono's DrawToBitmap leaves out child controls, so each child is drawn in its place.
                 For Each child As System.Windows.Forms.Control In Me._Control.Controls
-                    child.DrawToBitmap(bold, child.Bounds)
+                    child.DrawToBitmap(snapshot, child.Bounds)
                 Next
-                Return bold
+                Return snapshot
             End If
         End If
         Return CType(info.GetValue(Me._Control, Nothing), Image)

@@ -51,7 +51,7 @@ Public Class FormPrintHelperComponent
     ''' <summary>
     ''' A4 is the default. PageSetup overwrites it, and DocumentDetails reads it.
     ''' </summary>
-    Private _PaperSize As System.Drawing.Printing.PaperKind = Drawing.Printing.PaperKind.A4
+    Private _PaperKind As System.Drawing.Printing.PaperKind = Drawing.Printing.PaperKind.A4
     Private _ControlSettings As New ControlPrintSettings
 
     'Events
@@ -212,7 +212,7 @@ Public Class FormPrintHelperComponent
                 strLandscape = "Landscape"
             End If
             ' For A4 in portrait this gives "Name (A4 , Portrait )".
-            Return PrintDocument_Form.DocumentName & " (" & _PaperSize.ToString & " , " & strLandscape & " )"
+            Return PrintDocument_Form.DocumentName & " (" & _PaperKind.ToString & " , " & strLandscape & " )"
         End Get
     End Property
 
@@ -314,10 +314,10 @@ Public Class FormPrintHelperComponent
     <System.ComponentModel.Category("LANVATO Form Print Utility")> _
     Public Property PaperKind() As System.Drawing.Printing.PaperKind
         Get
-            Return _PaperSize
+            Return _PaperKind
         End Get
         Set(ByVal Value As System.Drawing.Printing.PaperKind)
-            _PaperSize = Value
+            _PaperKind = Value
         End Set
     End Property
 
@@ -728,7 +728,7 @@ Public Sub SetTableColumnFormats(ByVal myControl As System.Windows.Forms.Control
         ' no size, so paper of a custom size, as PageSetup may leave it, is kept.
         With PrintDocument_Form.DefaultPageSettings
             For Each size As Drawing.Printing.PaperSize In .PrinterSettings.PaperSizes
-                If size.Kind = _PaperSize AndAlso _PaperSize <> Drawing.Printing.PaperKind.Custom Then
+                If size.Kind = _PaperKind AndAlso _PaperKind <> Drawing.Printing.PaperKind.Custom Then
                     .PaperSize = size
                     Exit For
                 End If

@@ -167,10 +167,10 @@ Friend Class PrintSetting
     ''' Fills the whole bounding rectangle. With the default empty rectangle nothing is painted.
     ''' </summary>
     Public Sub PrintBackground(ByVal canvas As Graphics)
-        Dim bold As Brush = Brushes.Transparent
-        bold = New SolidBrush(Me.BackColour)
-        canvas.FillRectangle(bold, Me.BoundingRectangle)
-        bold.Dispose()
+        Dim backgroundbrush As Brush = Brushes.Transparent
+        backgroundbrush = New SolidBrush(Me.BackColour)
+        canvas.FillRectangle(backgroundbrush, Me.BoundingRectangle)
+        backgroundbrush.Dispose()
     End Sub
 
     ''' <summary>
