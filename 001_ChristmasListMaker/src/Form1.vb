@@ -223,7 +223,6 @@ Public Class Form1
         Savedlg.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         ' The dialog result is not checked; everything below is driven by Savedlg.FileName alone.
         Savedlg.ShowDialog()
-        Dim file As String = Savedlg.FileName
         ' Acts as the cancel test. The designer gives FileName a run of blanks, so a first
         ' cancelled dialog fails EndsWith("t") and nothing is written, while a name such as
         ' "list.clst" passes.

@@ -30,21 +30,19 @@ Public Class Uploader1
             ' Create an array of bytes for the file upload
             Dim Uploader As New Uploader.FileUploader
             Dim info As New System.IO.FileInfo(filename)
-            Dim B1 As Long = info.Length
-            Dim megabytes As Double
             ' The "/" here is floating division, so megabytes is the size in millions of bytes. A
             ' file of 4,800,000 bytes gives 4.8 and is sent, and one of 5,000,000 gives 5.0 and is
             ' skipped without notice.
-            megabytes = Convert.ToDouble(info.Length / 1000000)
+            Dim megabytes As Double = info.Length / 1000000
             If megabytes < 5 Then
                 Dim fs As New FileStream(filename, FileMode.Open, FileAccess.Read)
                 Dim br As BinaryReader = New BinaryReader(fs)
                 ' The size check keeps the length well inside Int32, so this conversion cannot
                 ' overflow.
-                Dim bytes() As Byte = br.ReadBytes(Convert.ToInt32(B1))
+                Dim bytes() As Byte = br.ReadBytes(Convert.ToInt32(info.Length))
                 br.Close()
                 ' Call the Web service
-                Dim result As String = Uploader.UploadFile(bytes, bareName)
+                Uploader.UploadFile(bytes, bareName)
                 fs.Close()
                 fs.Dispose()
             End If

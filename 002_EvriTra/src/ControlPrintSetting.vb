@@ -292,35 +292,26 @@ Public Class ControlPrintSetting
                     Dim h As Integer
                     Dim v As Integer
                     Select Case Me.VerticalAlignment
-                        Case VerticalAlignments.Top : v% = 0
-                        Case VerticalAlignments.Centre : v% = CInt(controlimage.Height / 2 - Me.BoundingRectangle.Height / 2)
-                        Case VerticalAlignments.Bottom : v% = controlimage.Height - Me.BoundingRectangle.Height
+                        Case VerticalAlignments.Top : v = 0
+                        Case VerticalAlignments.Centre : v = CInt(controlimage.Height / 2 - Me.BoundingRectangle.Height / 2)
+                        Case VerticalAlignments.Bottom : v = controlimage.Height - Me.BoundingRectangle.Height
                     End Select
                     Select Case Me.HorizontalAlignment
-                        Case HorizontalAlignments.Left : h% = 0
-                        Case HorizontalAlignments.Centre : h% = CInt(controlimage.Width / 2 - Me.BoundingRectangle.Width / 2)
-                        Case HorizontalAlignments.Right : h% = controlimage.Width - Me.BoundingRectangle.Width
+                        Case HorizontalAlignments.Left : h = 0
+                        Case HorizontalAlignments.Centre : h = CInt(controlimage.Width / 2 - Me.BoundingRectangle.Width / 2)
+                        Case HorizontalAlignments.Right : h = controlimage.Width - Me.BoundingRectangle.Width
                     End Select
                     'Capture the visible bit of the image, so that alignments are honoured.
                     Dim visibleimagebounds As New Rectangle(0, 0, Me.BoundingRectangle.Width, Me.BoundingRectangle.Height)
-                    If controlimage.Width > Me.BoundingRectangle.Width Then
-                        visibleimagebounds.X += h
-                    Else
-                        visibleimagebounds.X += h
-                    End If
-                    If controlimage.Height > Me.BoundingRectangle.Height Then
-                        visibleimagebounds.Y += v
-                    Else
-                        visibleimagebounds.Y += v
-                    End If
+                    visibleimagebounds.X += h
+                    visibleimagebounds.Y += v
                     ' Source and destination rectangles are the same size, so the image is not
                     ' scaled.
                     Canvas.DrawImage(controlimage, Me.BoundingRectangle, visibleimagebounds, GraphicsUnit.Pixel)
                 End If
             Case ControlPrintMethods.PrintAsText
                 Dim textformat As StringFormat = New StringFormat
-                Dim controlforecolorbrush As Brush = Brushes.Black
-                controlforecolorbrush = New SolidBrush(Me.ForeColour)
+                Dim controlforecolorbrush As Brush = New SolidBrush(Me.ForeColour)
                 ' Only horizontal alignment is applied to text, which starts at the top of the
                 ' rectangle. DrawString wraps the text inside the rectangle and clips whatever
                 ' falls outside it.

@@ -706,8 +706,7 @@ Public Sub SetTableColumnFormats(ByVal myControl As System.Windows.Forms.Control
         ElseIf TypeOf extendee Is System.Windows.Forms.Control Then
             Return True
         Else
-            ' Nothing converts to False for a Boolean result, so non-controls are not extended.
-            Return Nothing
+            Return False
         End If
 
     End Function
@@ -834,8 +833,6 @@ Public Sub SetTableColumnFormats(ByVal myControl As System.Windows.Forms.Control
     ''' <remarks></remarks>
     Private Sub DrawControl(ByVal g As System.Drawing.Graphics, ByVal ctlIn As ControlPrintSetting)
 
-        Dim result As ControlPrintSetting.ControlPrintMethods = ControlPrintSetting.ControlPrintMethods.PrintAsText
-
         'Check for owner drawn drawing
         Select Case ctlIn.PrintMethod
 
@@ -846,7 +843,6 @@ Public Sub SetTableColumnFormats(ByVal myControl As System.Windows.Forms.Control
                 If Me.OwnerDrawnDisable = True Then
                     DrawString(g, ctlIn.BoundingRectangle, ctlIn.VerticalAlignment, ctlIn.HorizontalAlignment, Brushes.Red, StringTrimming.None, ctlIn.PrintFont, ctlIn.Control.Name & "(owner drawn)")
                 Else
-                    Dim textdata As String = ctlIn.PropertyToPrint
                     ' The handler receives the page graphics and the setting. If no handler is
                     ' attached, nothing is drawn for this control.
                     RaiseEvent OwnerDrawnControlPrint(Me, New OwnerPrintControlEventArgs(g, ctlIn))

@@ -167,8 +167,7 @@ Friend Class PrintSetting
     ''' Fills the whole bounding rectangle. With the default empty rectangle nothing is painted.
     ''' </summary>
     Public Sub PrintBackground(ByVal canvas As Graphics)
-        Dim backgroundbrush As Brush = Brushes.Transparent
-        backgroundbrush = New SolidBrush(Me.BackColour)
+        Dim backgroundbrush As Brush = New SolidBrush(Me.BackColour)
         canvas.FillRectangle(backgroundbrush, Me.BoundingRectangle)
         backgroundbrush.Dispose()
     End Sub
